@@ -66,7 +66,7 @@ Partial Public Class frmSTART
         
     End Sub
 
-    Private Sub LinkLabel3_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel3_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel3.LinkClicked
         ' Process.Start passes the URL to the shell, which opens it in the default browser.
         Process.Start("http://www.vendor.example/group/software/")
 
