@@ -83,7 +83,7 @@ Partial Public Class frmSTART
         backupFile = Application.StartupPath() & "\BackUpCalvivio402_"
         filenameK = Application.StartupPath() & "\bacKUpCalvivio402.zip"
         FileCopy(filename, backupFile)
-        FileCopy(filenameK, backupFile)
+        FileCopy(filenameK, backupFile & ".zip")
     End Sub
 
 

@@ -26,7 +26,7 @@ Public Class frmSTARTTests
     End Sub
 
     <Fact>
-    Public Sub PictureClickBacksUpTheZip()
+    Public Sub PictureClickBacksUpDataFileAndZip()
         Dim zip As Byte() = {80, 75, 5, 6, 1, 2}
         File.WriteAllText(Place("Calvivio402.mng"), "data")
         File.WriteAllBytes(Place("bacKUpCalvivio402.zip"), zip)
@@ -34,9 +34,10 @@ Public Class frmSTARTTests
             Using f As New frmSTART()
                 Raise(f.Controls("PictureBox6"), "OnClick", EventArgs.Empty)
             End Using
-            Assert.Equal(zip, File.ReadAllBytes(Place("BackUpCalvivio402_")))
+            Assert.Equal("data", File.ReadAllText(Place("BackUpCalvivio402_")))
+            Assert.Equal(zip, File.ReadAllBytes(Place("BackUpCalvivio402_.zip")))
         Finally
-            For Each name In {"Calvivio402.mng", "bacKUpCalvivio402.zip", "BackUpCalvivio402_"}
+            For Each name In {"Calvivio402.mng", "bacKUpCalvivio402.zip", "BackUpCalvivio402_", "BackUpCalvivio402_.zip"}
                 File.Delete(Place(name))
             Next
         End Try
