@@ -49,7 +49,7 @@ Partial Public Class frmSTART
 
     End Sub
 
-    Private Sub Form3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmSTART_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
      
     End Sub
 
