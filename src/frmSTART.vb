@@ -39,7 +39,7 @@ Partial Public Class frmSTART
 
     End Sub
 
-    Private Sub Langueg(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub languagebutton_click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
        
     End Sub
