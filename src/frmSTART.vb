@@ -74,16 +74,16 @@ Partial Public Class frmSTART
 
     Private Sub PictureBox6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox6.Click
         Dim filename As String
-        Dim filenameK As String
+        Dim zipFilename As String
         Dim backupFile As String
 
         ' Paths come from Application.StartupPath, so both files must sit beside the executable.
         ' FileCopy throws if a source is missing, and the later copy is then skipped.
         filename = Application.StartupPath() & "\Calvivio402.mng"
         backupFile = Application.StartupPath() & "\BackUpCalvivio402_"
-        filenameK = Application.StartupPath() & "\bacKUpCalvivio402.zip"
+        zipFilename = Application.StartupPath() & "\bacKUpCalvivio402.zip"
         FileCopy(filename, backupFile)
-        FileCopy(filenameK, backupFile & ".zip")
+        FileCopy(zipFilename, backupFile & ".zip")
     End Sub
 
 
